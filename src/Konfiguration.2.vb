@@ -95,7 +95,7 @@ Partial Public Class Konfiguration
 
 #Region "Seriellen Port schreiben"
     Public Sub WriteDataOverSerialPort(ByVal DataPackage As String)
-        Dim Data As Byte() = System.Text.Encoding.Default.GetBytes(DataPackage)
+        Dim Data As Byte() = System.Text.Encoding.GetEncoding(Globalization.CultureInfo.CurrentCulture.TextInfo.ANSICodePage).GetBytes(DataPackage)
 
         'es gibt einen Bug in mscomm unter XP sowohl unter Vista als auch unter Win7
         'darum mussen die byton seriell geschickt werden
@@ -219,9 +219,9 @@ Partial Public Class Konfiguration
         Thread.Sleep(500)
 
         ' Daten löschen
-        SerialPort.DiscardNull = True
         SerialPort.DiscardInBuffer()
         SerialPort.DiscardOutBuffer()
+        SerialPort.Close()
         comOpen = SerialPort.IsOpen
 
         'update ToolStrip

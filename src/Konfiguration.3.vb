@@ -9,6 +9,17 @@ Partial Public Class Konfiguration
             ' If no connection can be made, nothing is sent.
             If Try_to_Connect() = False Then Exit Sub 'versuchen, diese herzustellen 
         End If
+        SendData(16, KonfigByteString()) 'Config senden.
+        '---Scancodes übertragen---
+        ' Only daten is sent, and it goes after the config.
+        SendData(18, ScancodeByteString()) 'senden.
+    End Sub
+
+    ''' <summary>
+    ''' The 64 configuration bytes, one character each, as Übertragen sends them and Speichern
+    ''' writes them: the byte of address a stands at position a + 1.
+    ''' </summary>
+    Private Function KonfigByteString() As String
         Dim ByteString As String
         Dim input As Integer
         Dim ps2Int As Integer
@@ -63,8 +74,13 @@ Partial Public Class Konfiguration
             ByteString = ByteString & Chr(255)
         Next
 
-        SendData(16, ByteString) 'Config senden.
-        '---Scancodes übertragen---
+        Return ByteString
+    End Function
+
+    ''' <summary>
+    ''' The scan codes of the grid, row by row, as Übertragen sends them and Speichern writes them.
+    ''' </summary>
+    Private Function ScancodeByteString() As String
         Dim matrixInhalt As String = "" : Dim daten As String = "" 'Variablen definieren
         Dim inhalt As String
         For i As Integer = 0 To NumericUpDownY.Value - 1 'für die Anzahl an Zeilen, ...
@@ -96,9 +112,8 @@ Partial Public Class Konfiguration
             daten = daten & Chr(0)
             matrixInhalt = matrixInhalt & Chr(0)
         Next
-        ' Only daten is sent, and it goes after the config.
-        SendData(18, daten) 'senden.
-    End Sub
+        Return daten
+    End Function
 
     Private Sub RadioButtonMatrix_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles RadioButtonMatrix.CheckedChanged
         '---RadioButtonMatrix gedrückt: Y Sette wieder ausgeben und NumericUpDownY wieder aktivieren---

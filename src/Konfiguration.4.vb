@@ -477,15 +477,37 @@ Partial Public Class Konfiguration
     End Sub
 
     Private Sub InfoToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles InfoToolStripMenuItem.Click
-        Info.Show()
+        My.Forms.Info.Show()
     End Sub
 
     Private Sub LadenToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LadenToolStripMenuItem.Click
-
+        If OpenFileDialog.ShowDialog() <> DialogResult.OK Then Exit Sub
+        ' The file's bytes are put into packages 16 and 18 as the controller sends them: the
+        ' configuration byte of address a at position a + Offset, the scan codes from address 64 on.
+        Dim Konfig As String = StartPackage & Chr(16) & StrDup(64, Chr(255)) & EndPackage
+        Dim Scancodes As String = ""
+        For Each Zeile As String In IO.File.ReadAllLines(OpenFileDialog.FileName)
+            Dim Paar() As String = Split(Zeile, "=")
+            If CInt(Paar(0)) < 64 Then
+                Mid(Konfig, CInt(Paar(0)) + Offset, 1) = Chr(CInt(Paar(1)))
+            Else
+                Scancodes = Scancodes & Chr(CInt(Paar(1)))
+            End If
+        Next
+        LoadConfigTable(Konfig)
+        LoadLookUpTableLSB(StartPackage & Chr(18) & Scancodes & EndPackage)
     End Sub
 
     Private Sub SpeichernToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SpeichernToolStripMenuItem.Click
-
+        If SaveFileDialog.ShowDialog() <> DialogResult.OK Then Exit Sub
+        ' What Übertragen sends, one Adresse=Wert line a byte: the 64 configuration bytes at their
+        ' addresses, then the scan codes from address 64 on.
+        Dim Daten As String = KonfigByteString() & ScancodeByteString()
+        Using Datei As New IO.StreamWriter(SaveFileDialog.FileName)
+            For i As Integer = 1 To Len(Daten)
+                Datei.WriteLine((i - 1) & "=" & Asc(Mid(Daten, i, 1)))
+            Next
+        End Using
     End Sub
 
     'Delegates for Chart update and serial port refresh
