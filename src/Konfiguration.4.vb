@@ -488,8 +488,9 @@ Partial Public Class Konfiguration
         Dim Scancodes As String = ""
         For Each Zeile As String In IO.File.ReadAllLines(OpenFileDialog.FileName)
             Dim Paar() As String = Split(Zeile, "=")
-            If CInt(Paar(0)) < 64 Then
-                Mid(Konfig, CInt(Paar(0)) + Offset, 1) = Chr(CInt(Paar(1)))
+            Dim Adresse As Integer = CInt(Paar(0))
+            If Adresse < 64 Then
+                Mid(Konfig, Adresse + Offset, 1) = Chr(CInt(Paar(1)))
             Else
                 Scancodes = Scancodes & Chr(CInt(Paar(1)))
             End If

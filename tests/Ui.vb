@@ -12,22 +12,27 @@ Friend Module Ui
         Return True
     End Function
 
-    ' Runs the action and answers the message box that it opens; returns the box's text.
-    Function MessageOf(ByVal action As Action) As String
-        Dim text As String = Nothing
+    ' Runs the action while a timer calls answer every 50 ms, as the modal window it opens runs.
+    Private Sub Answering(ByVal answer As Action, ByVal action As Action)
         Using watch As New Timer With {.Interval = 50}
-            AddHandler watch.Tick,
-                Sub()
-                    For Each open As Form In Application.OpenForms
-                        If open.GetType().Name <> "MessageBoxForm" Then Continue For
-                        text = CStr(open.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(open))
-                        open.Close()
-                        Exit For
-                    Next
-                End Sub
+            AddHandler watch.Tick, Sub() answer()
             watch.Start()
             action()
         End Using
+    End Sub
+
+    ' Runs the action and answers the message box that it opens; returns the box's text.
+    Function MessageOf(ByVal action As Action) As String
+        Dim text As String = Nothing
+        Answering(
+            Sub()
+                For Each open As Form In Application.OpenForms
+                    If open.GetType().Name <> "MessageBoxForm" Then Continue For
+                    text = CStr(open.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(open))
+                    open.Close()
+                    Exit For
+                Next
+            End Sub, action)
         Return text
     End Function
 
@@ -35,21 +40,17 @@ Friend Module Ui
     ' name and clicks Open or Save, or clicks Cancel where there is no file name.
     Sub AnswerFileDialog(ByVal dialog As FileDialog, ByVal fileName As String, ByVal action As Action)
         Dim part = Function(name As String) GetType(FileDialog).GetField(name, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(dialog)
-        Using watch As New Timer With {.Interval = 50}
-            AddHandler watch.Tick,
-                Sub()
-                    Dim window As Form = CType(part("form"), Form)
-                    If window Is Nothing OrElse Not window.Visible Then Return
-                    If fileName Is Nothing Then
-                        CType(part("cancelButton"), Button).PerformClick()
-                    Else
-                        CType(part("fileNameComboBox"), ComboBox).Text = fileName
-                        CType(part("openSaveButton"), Button).PerformClick()
-                    End If
-                End Sub
-            watch.Start()
-            action()
-        End Using
+        Answering(
+            Sub()
+                Dim window As Form = CType(part("form"), Form)
+                If window Is Nothing OrElse Not window.Visible Then Return
+                If fileName Is Nothing Then
+                    CType(part("cancelButton"), Button).PerformClick()
+                Else
+                    CType(part("fileNameComboBox"), ComboBox).Text = fileName
+                    CType(part("openSaveButton"), Button).PerformClick()
+                End If
+            End Sub, action)
     End Sub
 
     ' The form as My.Application makes it, shown; windows that an earlier test left open go first.
