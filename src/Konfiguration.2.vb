@@ -160,11 +160,12 @@ Partial Public Class Konfiguration
         End With
 
         Try
-            ' Only IOException is handled here; any other exception from Open passes to the
-            ' caller.
+            ' A missing port (IOException) and one that another program holds
+            ' (UnauthorizedAccessException) are handled here; any other exception from Open passes
+            ' to the caller.
             SerialPort.Open()
             comOpen = SerialPort.IsOpen
-        Catch ex As IOException
+        Catch ex As Exception When TypeOf ex Is IOException Or TypeOf ex Is UnauthorizedAccessException
             comOpen = False
             MsgBox(ex.Message)
         End Try
@@ -173,10 +174,10 @@ Partial Public Class Konfiguration
         If comOpen = True Then
             ' Gives the controller one second before the first command is sent.
             Thread.Sleep(1000)
-            ' Schreibe Reset-Data Befehl an MCU um Baudrate, Sensoren Anzahl und Kontrollerwert zu bekommen
-            WriteDataOverSerialPort(StartPackage & Chr(2) & Chr(1) & EndPackage)
             ' The receive handler sets this to True when a packet with command code 0 arrives.
             Acknowledge = False
+            ' Schreibe Reset-Data Befehl an MCU um Baudrate, Sensoren Anzahl und Kontrollerwert zu bekommen
+            WriteDataOverSerialPort(StartPackage & Chr(2) & Chr(1) & EndPackage)
 
             ' update tool strip
             ToolStripMenu_Change()

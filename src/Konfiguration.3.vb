@@ -9,10 +9,17 @@ Partial Public Class Konfiguration
             ' If no connection can be made, nothing is sent.
             If Try_to_Connect() = False Then Exit Sub 'versuchen, diese herzustellen 
         End If
-        SendData(16, KonfigByteString()) 'Config senden.
+        ' Both are built before anything is sent, so an entry that is no number stops the transfer.
+        Dim Konfig, Scancodes As String
+        Try
+            Konfig = KonfigByteString() : Scancodes = ScancodeByteString()
+        Catch ex As Exception
+            MsgBox(ex.Message) : Exit Sub
+        End Try
+        SendData(16, Konfig) 'Config senden.
         '---Scancodes übertragen---
         ' Only daten is sent, and it goes after the config.
-        SendData(18, ScancodeByteString()) 'senden.
+        SendData(18, Scancodes) 'senden.
     End Sub
 
     ''' <summary>
@@ -43,31 +50,31 @@ Partial Public Class Konfiguration
         'Ist dort kein Zahlenwert, wird &hFF aufgeschrieben (negativer gegenwert von Ziffern 0-9)
         'Ist dort 1, dann wird &h0 bis &hf aufgezeichnet weil &h0 = 1 ist.
         If SensorX1.Text <> "" Then : ByteString = ByteString & Chr(SensorX1.Text - 1) : Else : ByteString = ByteString & Chr(255) : End If
-        ' Entries are 1-based and sent 0-based, so "1" goes out as 0. Only an empty box sends 255,
-        ' and hidden boxes are still read.
-        If SensorX2.Text <> "" Then : ByteString = ByteString & Chr(SensorX2.Text - 1) : Else : ByteString = ByteString & Chr(255) : End If
-        If SensorX3.Text <> "" Then : ByteString = ByteString & Chr(SensorX3.Text - 1) : Else : ByteString = ByteString & Chr(255) : End If
-        If SensorX4.Text <> "" Then : ByteString = ByteString & Chr(SensorX4.Text - 1) : Else : ByteString = ByteString & Chr(255) : End If
-        If SensorX5.Text <> "" Then : ByteString = ByteString & Chr(SensorX5.Text - 1) : Else : ByteString = ByteString & Chr(255) : End If
-        If SensorX6.Text <> "" Then : ByteString = ByteString & Chr(SensorX6.Text - 1) : Else : ByteString = ByteString & Chr(255) : End If
-        If SensorX7.Text <> "" Then : ByteString = ByteString & Chr(SensorX7.Text - 1) : Else : ByteString = ByteString & Chr(255) : End If
-        If SensorX8.Text <> "" Then : ByteString = ByteString & Chr(SensorX8.Text - 1) : Else : ByteString = ByteString & Chr(255) : End If
-        If SensorX9.Text <> "" Then : ByteString = ByteString & Chr(SensorX9.Text - 1) : Else : ByteString = ByteString & Chr(255) : End If
-        If SensorX10.Text <> "" Then : ByteString = ByteString & Chr(SensorX10.Text - 1) : Else : ByteString = ByteString & Chr(255) : End If
-        If SensorX11.Text <> "" Then : ByteString = ByteString & Chr(SensorX11.Text - 1) : Else : ByteString = ByteString & Chr(255) : End If
-        If SensorX12.Text <> "" Then : ByteString = ByteString & Chr(SensorX12.Text - 1) : Else : ByteString = ByteString & Chr(255) : End If
-        If SensorX13.Text <> "" Then : ByteString = ByteString & Chr(SensorX13.Text - 1) : Else : ByteString = ByteString & Chr(255) : End If
-        If SensorX14.Text <> "" Then : ByteString = ByteString & Chr(SensorX14.Text - 1) : Else : ByteString = ByteString & Chr(255) : End If
-        If SensorX15.Text <> "" Then : ByteString = ByteString & Chr(SensorX15.Text - 1) : Else : ByteString = ByteString & Chr(255) : End If
-        If SensorX16.Text <> "" Then : ByteString = ByteString & Chr(SensorX16.Text - 1) : Else : ByteString = ByteString & Chr(255) : End If
-        If SensorY1.Text <> "" Then : ByteString = ByteString & Chr(SensorY1.Text - 1) : Else : ByteString = ByteString & Chr(255) : End If
-        If SensorY2.Text <> "" Then : ByteString = ByteString & Chr(SensorY2.Text - 1) : Else : ByteString = ByteString & Chr(255) : End If
-        If SensorY3.Text <> "" Then : ByteString = ByteString & Chr(SensorY3.Text - 1) : Else : ByteString = ByteString & Chr(255) : End If
-        If SensorY4.Text <> "" Then : ByteString = ByteString & Chr(SensorY4.Text - 1) : Else : ByteString = ByteString & Chr(255) : End If
-        If SensorY5.Text <> "" Then : ByteString = ByteString & Chr(SensorY5.Text - 1) : Else : ByteString = ByteString & Chr(255) : End If
-        If SensorY6.Text <> "" Then : ByteString = ByteString & Chr(SensorY6.Text - 1) : Else : ByteString = ByteString & Chr(255) : End If
-        If SensorY7.Text <> "" Then : ByteString = ByteString & Chr(SensorY7.Text - 1) : Else : ByteString = ByteString & Chr(255) : End If
-        If SensorY8.Text <> "" Then : ByteString = ByteString & Chr(SensorY8.Text - 1) : Else : ByteString = ByteString & Chr(255) : End If
+        ' Entries are 1-based and sent 0-based, so "1" goes out as 0. An empty box, or one that X or Y
+        ' (or Einzeltasten for SensorY1) hides, sends 255.
+        If NumericUpDownX.Value >= 2 And SensorX2.Text <> "" Then : ByteString = ByteString & Chr(SensorX2.Text - 1) : Else : ByteString = ByteString & Chr(255) : End If
+        If NumericUpDownX.Value >= 3 And SensorX3.Text <> "" Then : ByteString = ByteString & Chr(SensorX3.Text - 1) : Else : ByteString = ByteString & Chr(255) : End If
+        If NumericUpDownX.Value >= 4 And SensorX4.Text <> "" Then : ByteString = ByteString & Chr(SensorX4.Text - 1) : Else : ByteString = ByteString & Chr(255) : End If
+        If NumericUpDownX.Value >= 5 And SensorX5.Text <> "" Then : ByteString = ByteString & Chr(SensorX5.Text - 1) : Else : ByteString = ByteString & Chr(255) : End If
+        If NumericUpDownX.Value >= 6 And SensorX6.Text <> "" Then : ByteString = ByteString & Chr(SensorX6.Text - 1) : Else : ByteString = ByteString & Chr(255) : End If
+        If NumericUpDownX.Value >= 7 And SensorX7.Text <> "" Then : ByteString = ByteString & Chr(SensorX7.Text - 1) : Else : ByteString = ByteString & Chr(255) : End If
+        If NumericUpDownX.Value >= 8 And SensorX8.Text <> "" Then : ByteString = ByteString & Chr(SensorX8.Text - 1) : Else : ByteString = ByteString & Chr(255) : End If
+        If NumericUpDownX.Value >= 9 And SensorX9.Text <> "" Then : ByteString = ByteString & Chr(SensorX9.Text - 1) : Else : ByteString = ByteString & Chr(255) : End If
+        If NumericUpDownX.Value >= 10 And SensorX10.Text <> "" Then : ByteString = ByteString & Chr(SensorX10.Text - 1) : Else : ByteString = ByteString & Chr(255) : End If
+        If NumericUpDownX.Value >= 11 And SensorX11.Text <> "" Then : ByteString = ByteString & Chr(SensorX11.Text - 1) : Else : ByteString = ByteString & Chr(255) : End If
+        If NumericUpDownX.Value >= 12 And SensorX12.Text <> "" Then : ByteString = ByteString & Chr(SensorX12.Text - 1) : Else : ByteString = ByteString & Chr(255) : End If
+        If NumericUpDownX.Value >= 13 And SensorX13.Text <> "" Then : ByteString = ByteString & Chr(SensorX13.Text - 1) : Else : ByteString = ByteString & Chr(255) : End If
+        If NumericUpDownX.Value >= 14 And SensorX14.Text <> "" Then : ByteString = ByteString & Chr(SensorX14.Text - 1) : Else : ByteString = ByteString & Chr(255) : End If
+        If NumericUpDownX.Value >= 15 And SensorX15.Text <> "" Then : ByteString = ByteString & Chr(SensorX15.Text - 1) : Else : ByteString = ByteString & Chr(255) : End If
+        If NumericUpDownX.Value >= 16 And SensorX16.Text <> "" Then : ByteString = ByteString & Chr(SensorX16.Text - 1) : Else : ByteString = ByteString & Chr(255) : End If
+        If RadioButtonMatrix.Checked And SensorY1.Text <> "" Then : ByteString = ByteString & Chr(SensorY1.Text - 1) : Else : ByteString = ByteString & Chr(255) : End If
+        If NumericUpDownY.Value >= 2 And SensorY2.Text <> "" Then : ByteString = ByteString & Chr(SensorY2.Text - 1) : Else : ByteString = ByteString & Chr(255) : End If
+        If NumericUpDownY.Value >= 3 And SensorY3.Text <> "" Then : ByteString = ByteString & Chr(SensorY3.Text - 1) : Else : ByteString = ByteString & Chr(255) : End If
+        If NumericUpDownY.Value >= 4 And SensorY4.Text <> "" Then : ByteString = ByteString & Chr(SensorY4.Text - 1) : Else : ByteString = ByteString & Chr(255) : End If
+        If NumericUpDownY.Value >= 5 And SensorY5.Text <> "" Then : ByteString = ByteString & Chr(SensorY5.Text - 1) : Else : ByteString = ByteString & Chr(255) : End If
+        If NumericUpDownY.Value >= 6 And SensorY6.Text <> "" Then : ByteString = ByteString & Chr(SensorY6.Text - 1) : Else : ByteString = ByteString & Chr(255) : End If
+        If NumericUpDownY.Value >= 7 And SensorY7.Text <> "" Then : ByteString = ByteString & Chr(SensorY7.Text - 1) : Else : ByteString = ByteString & Chr(255) : End If
+        If NumericUpDownY.Value >= 8 And SensorY8.Text <> "" Then : ByteString = ByteString & Chr(SensorY8.Text - 1) : Else : ByteString = ByteString & Chr(255) : End If
         ' Header 7 plus 16 active flags plus 24 sensor bytes makes 47, so 17 bytes of 255 bring
         ' the config to exactly 64 bytes.
         For i = 1 To 17 'Die restlichen 17 Bytes des 64 Byte großen Config-Files Invalidieren.
@@ -86,11 +93,11 @@ Partial Public Class Konfiguration
         For i As Integer = 0 To NumericUpDownY.Value - 1 'für die Anzahl an Zeilen, ...
             For m As Integer = 0 To NumericUpDownX.Value - 1 '... die Anzahl an Spalten nach
                 inhalt = DataGridView.Item(m, i).Value 'suche den gegenwert jedes Elements in der DataGridView und speichere es in Feld hp in format &hXX
-                ' Cells with no value, or more than four characters, add no byte at all. Every
-                ' later scan code then moves up one place.
-                If Len(inhalt) = 2 Or Len(inhalt) = 1 Then 'Wenn der Wert, der eingegeben wurde zwei oder nur ein Zeichen hatte (&hX oder &hXX), ...
+                ' Every cell adds one byte: an empty one scan code 0, one of more than four
+                ' characters its whole value, which stops the transfer when it is over FF.
+                If Len(inhalt) <= 2 Or Len(inhalt) > 4 Then 'Wenn der Wert, der eingegeben wurde zwei oder nur ein Zeichen hatte (&hX oder &hXX), ...
                     matrixInhalt = matrixInhalt & Chr(0) 'dann setzte einen Blinddaten (&h00) als Index der Matrix (Matrix wird als feld im count 0-255 deklariert)...
-                    daten = daten & Chr(CLng("&H" & inhalt)) 'und schreibe die eingegebenen daten an dessen Stelle
+                    daten = daten & Chr(CLng("&H0" & inhalt)) 'und schreibe die eingegebenen daten an dessen Stelle
                 End If
                 ' Three characters mean one hex digit of index and two of data. For example "1A3"
                 ' gives index 1 and data &HA3.
@@ -106,7 +113,7 @@ Partial Public Class Konfiguration
             Next
         Next
         Dim grd As Decimal = ((NumericUpDownX.Value * NumericUpDownY.Value) + 1) 'Füge so viele byte zwischen daten und index ein, wie ...
-        ' Adds 64 - X*Y zero bytes, so a grid with every cell filled ends up at 64 bytes. For
+        ' Adds 64 - X*Y zero bytes, so the scan codes always end up at 64 bytes. For
         ' example 4x3 gives 12 data bytes plus 52 padding bytes. With 8x8 the loop adds nothing.
         For k = grd To 64 'Eingänge/Ausgänge existieren, um jeden Index der Matrix einen Wert zuzuschreiben
             daten = daten & Chr(0)
@@ -158,7 +165,8 @@ Partial Public Class Konfiguration
 
     Private Sub NumericUpDownX_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles NumericUpDownX.ValueChanged
         '---NumericUpDownX wurde hoch oder runter gezählt---
-        If NumericUpDownX.Value + NumericUpDownY.Value > 16 And NumericUpDownX.Value <> 16 Then 'Falls mehr als 16 Eingänge eingestellt sind:
+        ' X = 16 passes only with Y = 1, as Einzeltasten use all 16 inputs.
+        If NumericUpDownX.Value + NumericUpDownY.Value > 16 And (NumericUpDownX.Value <> 16 Or NumericUpDownY.Value > 1) Then 'Falls mehr als 16 Eingänge eingestellt sind:
             MsgBox("Sie haben nur 16 Eingänge zur Verfügung")
             ' Lowering X re-enters this handler with the smaller value. Exit Sub stops the
             ' rejected count from being applied.

@@ -502,8 +502,13 @@ Partial Public Class Konfiguration
     Private Sub SpeichernToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SpeichernToolStripMenuItem.Click
         If SaveFileDialog.ShowDialog() <> DialogResult.OK Then Exit Sub
         ' What Übertragen sends, one Adresse=Wert line a byte: the 64 configuration bytes at their
-        ' addresses, then the scan codes from address 64 on.
-        Dim Daten As String = KonfigByteString() & ScancodeByteString()
+        ' addresses, then the scan codes from address 64 on. An entry that is no number writes no file.
+        Dim Daten As String
+        Try
+            Daten = KonfigByteString() & ScancodeByteString()
+        Catch ex As Exception
+            MsgBox(ex.Message) : Exit Sub
+        End Try
         Using Datei As New IO.StreamWriter(SaveFileDialog.FileName)
             For i As Integer = 1 To Len(Daten)
                 Datei.WriteLine((i - 1) & "=" & Asc(Mid(Daten, i, 1)))

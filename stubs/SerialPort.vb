@@ -1,7 +1,8 @@
 ' Stand-in for System.IO.Ports.SerialPort. Mono's class cannot open a pseudo-terminal (it fails
 ' when it sets DTR) and never raises DataReceived. This one works on the device file that PortName
 ' names, through the C library: line settings are left to the device (socat sets its
-' pseudo-terminals raw), received bytes wait in a queue, and DataReceived is raised on a worker
+' pseudo-terminals raw), the device is locked while open, as a Windows port is opened by one
+' program at a time, received bytes wait in a queue, and DataReceived is raised on a worker
 ' thread, one handler at a time, while bytes wait to be read. Not built on Windows.
 
 Namespace Global.System.IO.Ports
@@ -21,9 +22,11 @@ Namespace Global.System.IO.Ports
         Private Declare Function close Lib "libc" (ByVal fd As Integer) As Integer
         Private Declare Function poll Lib "libc" (ByRef fds As PollFd, ByVal count As UIntPtr, ByVal timeout As Integer) As Integer
         Private Declare Function tcflush Lib "libc" (ByVal fd As Integer, ByVal queue As Integer) As Integer
+        Private Declare Function flock Lib "libc" (ByVal fd As Integer, ByVal operation As Integer) As Integer
 
         Private Const O_RDWR_NOCTTY As Integer = &H102
         Private Const ENOENT As Integer = 2
+        Private Const LOCK_EX_NB As Integer = 6
 
         Public Event DataReceived As SerialDataReceivedEventHandler
 
@@ -59,6 +62,10 @@ Namespace Global.System.IO.Ports
             If device < 0 Then
                 If Runtime.InteropServices.Marshal.GetLastWin32Error() = ENOENT Then Throw New IOException("The port '" & PortName & "' does not exist.")
                 Throw New IOException("The port '" & PortName & "' cannot be opened.")
+            End If
+            If flock(device, LOCK_EX_NB) <> 0 Then
+                close(device)
+                Throw New UnauthorizedAccessException("Access to the port '" & PortName & "' is denied.")
             End If
             Dim queue As New Queue(Of Byte)
             fd = device

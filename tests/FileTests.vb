@@ -29,6 +29,16 @@ Public Class FileTests
     End Sub
 
     <Fact>
+    Public Sub Save_AnEntryThatIsNoNumberIsShownAndNoFileIsWritten()
+        Dim form As Konfiguration = Arranged()
+        form.DataGridView(0, 0).Value = "ZZ"
+        Dim file As String = Path.Combine(Path.GetTempPath(), Guid.NewGuid().ToString("N") & ".ini")
+        Assert.Contains("ZZ", MessageOf(Sub() AnswerFileDialog(form.SaveFileDialog, file, Sub() form.SpeichernToolStripMenuItem.PerformClick())))
+        Assert.False(IO.File.Exists(file))
+        form.Close()
+    End Sub
+
+    <Fact>
     Public Sub Load_PutsASavedAssignmentBack()
         Dim form As Konfiguration = Arranged()
         Dim file As String = Path.Combine(Path.GetTempPath(), Guid.NewGuid().ToString("N") & ".ini")

@@ -46,6 +46,12 @@ Public Class FormTests
         Assert.Equal("Sie haben nur 16 Eingänge zur Verfügung", MessageOf(Sub() form.NumericUpDownX.Value = 13))
         Assert.Equal(12, form.NumericUpDownX.Value)
         Assert.Equal(12, form.DataGridView.ColumnCount)
+        Assert.Equal("Sie haben nur 16 Eingänge zur Verfügung", MessageOf(Sub() form.NumericUpDownX.Value = 16))
+        Assert.Equal(12, form.NumericUpDownX.Value)
+        ' Single keys may use all 16 inputs.
+        form.RadioButtonSingle.Checked = True
+        Assert.Null(MessageOf(Sub() form.NumericUpDownX.Value = 16))
+        Assert.Equal(16, form.DataGridView.ColumnCount)
         form.Close()
     End Sub
 

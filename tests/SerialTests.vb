@@ -28,12 +28,24 @@ Public Class SerialTests
     End Sub
 
     <Fact>
-    Public Sub OpenPort_WithoutPortShowsTheErrorAndKeepsTheStatus()
+    Public Sub OpenPort_WithoutPortOrWithABusyOneShowsTheErrorAndKeepsTheStatus()
         Dim form As Konfiguration = StartForm()
         Dim message As String = MessageOf(Sub() form.ÖffnenToolStripMenuItem.PerformClick())
         Assert.Contains("COM3", message)
         Assert.Equal("Port nicht geöffnet", form.ToolStripStatusLabel1.Text)
         form.Close()
+
+        Using peer As New Peer()
+            ' Another instance of the program holds the port.
+            Dim other As New Konfiguration()
+            Assert.True(other.Try_to_Connect())
+            form = StartForm()
+            message = MessageOf(Sub() form.ÖffnenToolStripMenuItem.PerformClick())
+            Assert.Contains("denied", message)
+            Assert.Equal("Port nicht geöffnet", form.ToolStripStatusLabel1.Text)
+            form.Dispose()
+            other.Dispose()
+        End Using
     End Sub
 
     <Fact>
@@ -154,12 +166,15 @@ Public Class SerialTests
             form.TabControl.SelectedTab = form.TabPageBelegung
             form.RadioButtonUSB.Checked = True
             form.RadioButtonMatrix.Checked = True
-            form.NumericUpDownX.Value = 2
+            form.NumericUpDownX.Value = 3
             form.NumericUpDownY.Value = 2
             form.SensorX1.Text = "1"
+            form.SensorX3.Text = "5"
             form.SensorY1.Text = "3"
             form.SensorY2.Text = "16"
-            ' Two characters are data alone, three and four carry an index first; an empty cell adds nothing.
+            ' SensorX3 is hidden again, so its entry is not sent.
+            form.NumericUpDownX.Value = 2
+            ' Two characters are data alone, three and four carry an index first; an empty cell is 0.
             form.DataGridView(0, 0).Value = "1C"
             form.DataGridView(0, 1).Value = "1A3"
             form.DataGridView(1, 1).Value = "0204"
@@ -167,8 +182,29 @@ Public Class SerialTests
             Assert.Equal(Reset, peer.Take(5))
             Dim config As Byte() = Peer.Config(2, 1, 4, 1, 5, 2, 6, 2, 23, 0, 39, 2, 40, 15)
             Assert.Equal(New Byte() {85, 16}.Concat(config).Concat({13, 10}), peer.Take(68))
-            Dim scanCodes As Byte() = New Byte() {&H1C, &HA3, &H4}.Concat(New Byte(59) {}).ToArray()
-            Assert.Equal(New Byte() {85, 18}.Concat(scanCodes).Concat({13, 10}), peer.Take(67))
+            Dim scanCodes As Byte() = New Byte() {&H1C, 0, &HA3, &H4}.Concat(New Byte(59) {}).ToArray()
+            Assert.Equal(New Byte() {85, 18}.Concat(scanCodes).Concat({13, 10}), peer.Take(68))
+            form.Dispose()
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub WriteAssignment_AnEntryThatIsNoNumberIsShownAndNothingIsSent()
+        Using peer As New Peer()
+            Dim form As Konfiguration = Connected(peer)
+            form.TabControl.SelectedTab = form.TabPageBelegung
+            form.SensorX1.Text = "1"
+            form.DataGridView(0, 0).Value = "ZZ"
+            Assert.Contains("ZZ", MessageOf(Sub() form.ButtonKonfigÜbertragen.PerformClick()))
+            form.DataGridView(0, 0).Value = "1001C"
+            Assert.NotNull(MessageOf(Sub() form.ButtonKonfigÜbertragen.PerformClick()))
+            form.DataGridView(0, 0).Value = "0001C"
+            form.SensorX1.Text = "x"
+            Assert.NotNull(MessageOf(Sub() form.ButtonKonfigÜbertragen.PerformClick()))
+            form.SensorX1.Text = "1"
+            form.ButtonKonfigÜbertragen.PerformClick()
+            Assert.Equal(New Byte() {85, 16, 0, 0, 0, 0, 0, 1, 1}, peer.Take(68).Take(9))
+            Assert.Equal(New Byte() {85, 18, &H1C}, peer.Take(3))
             form.Dispose()
         End Using
     End Sub
