@@ -15,10 +15,15 @@ Public Class FileTests
         Return form
     End Function
 
+    ' A path for a file that does not exist yet.
+    Private Shared Function NewIniFile() As String
+        Return Path.Combine(Path.GetTempPath(), Guid.NewGuid().ToString("N") & ".ini")
+    End Function
+
     <Fact>
     Public Sub Save_WritesTheAssignmentAsAddressValueLines()
         Dim form As Konfiguration = Arranged()
-        Dim file As String = Path.Combine(Path.GetTempPath(), Guid.NewGuid().ToString("N") & ".ini")
+        Dim file As String = NewIniFile()
         AnswerFileDialog(form.SaveFileDialog, file, Sub() form.SpeichernToolStripMenuItem.PerformClick())
         Dim lines As String() = IO.File.ReadAllLines(file)
         Assert.Equal(128, lines.Length)
@@ -32,7 +37,7 @@ Public Class FileTests
     Public Sub Save_AnEntryThatIsNoNumberIsShownAndNoFileIsWritten()
         Dim form As Konfiguration = Arranged()
         form.DataGridView(0, 0).Value = "ZZ"
-        Dim file As String = Path.Combine(Path.GetTempPath(), Guid.NewGuid().ToString("N") & ".ini")
+        Dim file As String = NewIniFile()
         Assert.Contains("ZZ", MessageOf(Sub() AnswerFileDialog(form.SaveFileDialog, file, Sub() form.SpeichernToolStripMenuItem.PerformClick())))
         Assert.False(IO.File.Exists(file))
         form.Close()
@@ -41,7 +46,7 @@ Public Class FileTests
     <Fact>
     Public Sub Load_PutsASavedAssignmentBack()
         Dim form As Konfiguration = Arranged()
-        Dim file As String = Path.Combine(Path.GetTempPath(), Guid.NewGuid().ToString("N") & ".ini")
+        Dim file As String = NewIniFile()
         AnswerFileDialog(form.SaveFileDialog, file, Sub() form.SpeichernToolStripMenuItem.PerformClick())
         form.LoadConfigTable(Package(16, Peer.Config()))
         form.RadioButtonNone.Checked = True

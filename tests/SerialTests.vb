@@ -11,6 +11,14 @@ Public Class SerialTests
         Return bytes
     End Function
 
+    ' The controller's threshold (17) and configuration (16) replies, waited for until they
+    ' enable Übertragen again.
+    Private Shared Sub Replied(ByVal peer As Peer, ByVal form As Konfiguration, ByVal thresholds As Byte(), ByVal config As Byte())
+        peer.Send(17, thresholds)
+        peer.Send(16, config)
+        Assert.True(WaitFor(Function() form.ButtonÜbertragen.Enabled))
+    End Sub
+
     Private Shared Function Connected(ByVal peer As Peer) As Konfiguration
         Dim form As Konfiguration = StartForm()
         form.ÖffnenToolStripMenuItem.PerformClick()
@@ -52,9 +60,7 @@ Public Class SerialTests
     Public Sub ClosePort_SendsPendingSettingsAndSaveThenCloses()
         Using peer As New Peer()
             Dim form As Konfiguration = Connected(peer)
-            peer.Send(17, Thresholds(0, 200))
-            peer.Send(16, Peer.Config(7, 1))
-            Assert.True(WaitFor(Function() form.ButtonÜbertragen.Enabled))
+            Replied(peer, form, Thresholds(0, 200), Peer.Config(7, 1))
             form.SchließenToolStripMenuItem.PerformClick()
             Assert.Equal(New Byte() {85, 33, 0, 200, 1, 13, 10}, peer.Take(7))
             Assert.Equal(Save, peer.Take(5))
@@ -71,9 +77,7 @@ Public Class SerialTests
             form.Button_Sensor3.PerformClick()
             Assert.Equal(Reset, peer.Take(5))
             Assert.Equal(New Byte() {85, 32, 2, 13, 10}, peer.Take(5))
-            peer.Send(17, Thresholds(2, 77))
-            peer.Send(16, Peer.Config(7 + 2, 1))
-            Assert.True(WaitFor(Function() form.ButtonÜbertragen.Enabled))
+            Replied(peer, form, Thresholds(2, 77), Peer.Config(7 + 2, 1))
             Assert.True(form.NumericUpDownSchwellwert.Enabled And form.CheckBoxAktiv.Enabled)
             Assert.Equal(77, form.NumericUpDownSchwellwert.Value)
             Assert.True(form.CheckBoxAktiv.Checked)
@@ -119,18 +123,14 @@ Public Class SerialTests
     Public Sub SensorSettings_SendsThresholdAndActiveAndLocksUntilTheReplies()
         Using peer As New Peer()
             Dim form As Konfiguration = Connected(peer)
-            peer.Send(17, Thresholds(0, 0))
-            peer.Send(16, Peer.Config(7, 1))
-            Assert.True(WaitFor(Function() form.ButtonÜbertragen.Enabled))
+            Replied(peer, form, Thresholds(0, 0), Peer.Config(7, 1))
             form.NumericUpDownSchwellwert.Value = 180
             form.CheckBoxAktiv.Checked = False
             form.ButtonÜbertragen.PerformClick()
             Assert.Equal(New Byte() {85, 33, 0, 180, 0, 13, 10}, peer.Take(7))
             Assert.False(form.NumericUpDownSchwellwert.Enabled Or form.CheckBoxAktiv.Enabled Or form.ButtonÜbertragen.Enabled)
             Assert.Equal(Color.LightCoral, form.Button_Sensor1.BackColor)
-            peer.Send(17, Thresholds(0, 180))
-            peer.Send(16, Peer.Config())
-            Assert.True(WaitFor(Function() form.ButtonÜbertragen.Enabled))
+            Replied(peer, form, Thresholds(0, 180), Peer.Config())
             Assert.True(form.NumericUpDownSchwellwert.Enabled And form.CheckBoxAktiv.Enabled)
             form.Dispose()
         End Using
