@@ -590,14 +590,14 @@ Partial Class Konfiguration
         Me.Label4.Location = New System.Drawing.Point(565, 18)
         Me.Label4.Name = "Label4"
         Me.Label4.Size = New System.Drawing.Size(119, 13)
-        Me.Label4.TabIndex = ColSensorTable_ADDR
+        Me.Label4.TabIndex = 23
         Me.Label4.Text = "Schwellwert (max. 255):"
         '
         'Button_Sensor16
         '
         Me.Button_Sensor16.Location = New System.Drawing.Point(496, 42)
         Me.Button_Sensor16.Name = "Button_Sensor16"
-        Me.Button_Sensor16.Size = New System.Drawing.Size(63, ColSensorTable_ADDR)
+        Me.Button_Sensor16.Size = New System.Drawing.Size(63, 23)
         Me.Button_Sensor16.TabIndex = 22
         Me.Button_Sensor16.Text = "Sensor16"
         Me.Button_Sensor16.UseVisualStyleBackColor = True
@@ -606,7 +606,7 @@ Partial Class Konfiguration
         '
         Me.Button_Sensor15.Location = New System.Drawing.Point(427, 42)
         Me.Button_Sensor15.Name = "Button_Sensor15"
-        Me.Button_Sensor15.Size = New System.Drawing.Size(63, ColSensorTable_ADDR)
+        Me.Button_Sensor15.Size = New System.Drawing.Size(63, 23)
         Me.Button_Sensor15.TabIndex = 21
         Me.Button_Sensor15.Text = "Sensor15"
         Me.Button_Sensor15.UseVisualStyleBackColor = True
@@ -615,7 +615,7 @@ Partial Class Konfiguration
         '
         Me.Button_Sensor14.Location = New System.Drawing.Point(358, 42)
         Me.Button_Sensor14.Name = "Button_Sensor14"
-        Me.Button_Sensor14.Size = New System.Drawing.Size(63, ColSensorTable_ADDR)
+        Me.Button_Sensor14.Size = New System.Drawing.Size(63, 23)
         Me.Button_Sensor14.TabIndex = 20
         Me.Button_Sensor14.Text = "Sensor14"
         Me.Button_Sensor14.UseVisualStyleBackColor = True
@@ -624,7 +624,7 @@ Partial Class Konfiguration
         '
         Me.Button_Sensor13.Location = New System.Drawing.Point(289, 42)
         Me.Button_Sensor13.Name = "Button_Sensor13"
-        Me.Button_Sensor13.Size = New System.Drawing.Size(63, ColSensorTable_ADDR)
+        Me.Button_Sensor13.Size = New System.Drawing.Size(63, 23)
         Me.Button_Sensor13.TabIndex = 19
         Me.Button_Sensor13.Text = "Sensor13"
         Me.Button_Sensor13.UseVisualStyleBackColor = True
@@ -633,7 +633,7 @@ Partial Class Konfiguration
         '
         Me.Button_Sensor12.Location = New System.Drawing.Point(220, 42)
         Me.Button_Sensor12.Name = "Button_Sensor12"
-        Me.Button_Sensor12.Size = New System.Drawing.Size(63, ColSensorTable_ADDR)
+        Me.Button_Sensor12.Size = New System.Drawing.Size(63, 23)
         Me.Button_Sensor12.TabIndex = 18
         Me.Button_Sensor12.Text = "Sensor12"
         Me.Button_Sensor12.UseVisualStyleBackColor = True
@@ -642,7 +642,7 @@ Partial Class Konfiguration
         '
         Me.Button_Sensor11.Location = New System.Drawing.Point(151, 42)
         Me.Button_Sensor11.Name = "Button_Sensor11"
-        Me.Button_Sensor11.Size = New System.Drawing.Size(63, ColSensorTable_ADDR)
+        Me.Button_Sensor11.Size = New System.Drawing.Size(63, 23)
         Me.Button_Sensor11.TabIndex = 17
         Me.Button_Sensor11.Text = "Sensor11"
         Me.Button_Sensor11.UseVisualStyleBackColor = True
@@ -651,7 +651,7 @@ Partial Class Konfiguration
         '
         Me.Button_Sensor10.Location = New System.Drawing.Point(82, 42)
         Me.Button_Sensor10.Name = "Button_Sensor10"
-        Me.Button_Sensor10.Size = New System.Drawing.Size(63, ColSensorTable_ADDR)
+        Me.Button_Sensor10.Size = New System.Drawing.Size(63, 23)
         Me.Button_Sensor10.TabIndex = 16
         Me.Button_Sensor10.Text = "Sensor10"
         Me.Button_Sensor10.UseVisualStyleBackColor = True
@@ -660,7 +660,7 @@ Partial Class Konfiguration
         '
         Me.Button_Sensor9.Location = New System.Drawing.Point(13, 42)
         Me.Button_Sensor9.Name = "Button_Sensor9"
-        Me.Button_Sensor9.Size = New System.Drawing.Size(63, ColSensorTable_ADDR)
+        Me.Button_Sensor9.Size = New System.Drawing.Size(63, 23)
         Me.Button_Sensor9.TabIndex = 15
         Me.Button_Sensor9.Text = "Sensor9"
         Me.Button_Sensor9.UseVisualStyleBackColor = True
@@ -669,7 +669,7 @@ Partial Class Konfiguration
         '
         Me.Button_Sensor8.Location = New System.Drawing.Point(496, 13)
         Me.Button_Sensor8.Name = "Button_Sensor8"
-        Me.Button_Sensor8.Size = New System.Drawing.Size(63, ColSensorTable_ADDR)
+        Me.Button_Sensor8.Size = New System.Drawing.Size(63, 23)
         Me.Button_Sensor8.TabIndex = 14
         Me.Button_Sensor8.Text = "Sensor8"
         Me.Button_Sensor8.UseVisualStyleBackColor = True
@@ -678,7 +678,7 @@ Partial Class Konfiguration
         '
         Me.Button_Sensor7.Location = New System.Drawing.Point(427, 13)
         Me.Button_Sensor7.Name = "Button_Sensor7"
-        Me.Button_Sensor7.Size = New System.Drawing.Size(63, ColSensorTable_ADDR)
+        Me.Button_Sensor7.Size = New System.Drawing.Size(63, 23)
         Me.Button_Sensor7.TabIndex = 13
         Me.Button_Sensor7.Text = "Sensor7"
         Me.Button_Sensor7.UseVisualStyleBackColor = True
@@ -687,7 +687,7 @@ Partial Class Konfiguration
         '
         Me.Button_Sensor6.Location = New System.Drawing.Point(358, 13)
         Me.Button_Sensor6.Name = "Button_Sensor6"
-        Me.Button_Sensor6.Size = New System.Drawing.Size(63, ColSensorTable_ADDR)
+        Me.Button_Sensor6.Size = New System.Drawing.Size(63, 23)
         Me.Button_Sensor6.TabIndex = 12
         Me.Button_Sensor6.Text = "Sensor6"
         Me.Button_Sensor6.UseVisualStyleBackColor = True
@@ -696,7 +696,7 @@ Partial Class Konfiguration
         '
         Me.Button_Sensor5.Location = New System.Drawing.Point(289, 13)
         Me.Button_Sensor5.Name = "Button_Sensor5"
-        Me.Button_Sensor5.Size = New System.Drawing.Size(63, ColSensorTable_ADDR)
+        Me.Button_Sensor5.Size = New System.Drawing.Size(63, 23)
         Me.Button_Sensor5.TabIndex = 11
         Me.Button_Sensor5.Text = "Sensor5"
         Me.Button_Sensor5.UseVisualStyleBackColor = True
@@ -705,7 +705,7 @@ Partial Class Konfiguration
         '
         Me.Button_Sensor4.Location = New System.Drawing.Point(220, 13)
         Me.Button_Sensor4.Name = "Button_Sensor4"
-        Me.Button_Sensor4.Size = New System.Drawing.Size(63, ColSensorTable_ADDR)
+        Me.Button_Sensor4.Size = New System.Drawing.Size(63, 23)
         Me.Button_Sensor4.TabIndex = 10
         Me.Button_Sensor4.Text = "Sensor4"
         Me.Button_Sensor4.UseVisualStyleBackColor = True
@@ -714,7 +714,7 @@ Partial Class Konfiguration
         '
         Me.Button_Sensor3.Location = New System.Drawing.Point(151, 13)
         Me.Button_Sensor3.Name = "Button_Sensor3"
-        Me.Button_Sensor3.Size = New System.Drawing.Size(63, ColSensorTable_ADDR)
+        Me.Button_Sensor3.Size = New System.Drawing.Size(63, 23)
         Me.Button_Sensor3.TabIndex = 9
         Me.Button_Sensor3.Text = "Sensor3"
         Me.Button_Sensor3.UseVisualStyleBackColor = True
@@ -723,7 +723,7 @@ Partial Class Konfiguration
         '
         Me.Button_Sensor2.Location = New System.Drawing.Point(82, 13)
         Me.Button_Sensor2.Name = "Button_Sensor2"
-        Me.Button_Sensor2.Size = New System.Drawing.Size(63, ColSensorTable_ADDR)
+        Me.Button_Sensor2.Size = New System.Drawing.Size(63, 23)
         Me.Button_Sensor2.TabIndex = 8
         Me.Button_Sensor2.Text = "Sensor2"
         Me.Button_Sensor2.UseVisualStyleBackColor = True
@@ -732,7 +732,7 @@ Partial Class Konfiguration
         '
         Me.Button_Sensor1.Location = New System.Drawing.Point(13, 13)
         Me.Button_Sensor1.Name = "Button_Sensor1"
-        Me.Button_Sensor1.Size = New System.Drawing.Size(63, ColSensorTable_ADDR)
+        Me.Button_Sensor1.Size = New System.Drawing.Size(63, 23)
         Me.Button_Sensor1.TabIndex = 7
         Me.Button_Sensor1.Text = "Sensor1"
         Me.Button_Sensor1.UseVisualStyleBackColor = True
@@ -742,7 +742,7 @@ Partial Class Konfiguration
         Me.ButtonÜbertragen.Enabled = False
         Me.ButtonÜbertragen.Location = New System.Drawing.Point(664, 42)
         Me.ButtonÜbertragen.Name = "ButtonÜbertragen"
-        Me.ButtonÜbertragen.Size = New System.Drawing.Size(75, ColSensorTable_ADDR)
+        Me.ButtonÜbertragen.Size = New System.Drawing.Size(75, 23)
         Me.ButtonÜbertragen.TabIndex = 6
         Me.ButtonÜbertragen.Text = "Übertragen"
         Me.ButtonÜbertragen.UseVisualStyleBackColor = True
@@ -1416,7 +1416,7 @@ Partial Class Konfiguration
         Me.TextBox3.MaxLength = 2
         Me.TextBox3.Name = "TextBox3"
         Me.TextBox3.Size = New System.Drawing.Size(34, 20)
-        Me.TextBox3.TabIndex = ColSensorTable_ADDR
+        Me.TextBox3.TabIndex = 23
         Me.TextBox3.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         Me.TextBox3.Visible = False
         '
@@ -1436,7 +1436,7 @@ Partial Class Konfiguration
         Me.SensorX15.MaxLength = 2
         Me.SensorX15.Name = "SensorX15"
         Me.SensorX15.Size = New System.Drawing.Size(34, 20)
-        Me.SensorX15.TabIndex = ColSensorTable_ADDR
+        Me.SensorX15.TabIndex = 23
         Me.SensorX15.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         Me.SensorX15.Visible = False
         '
@@ -1820,7 +1820,7 @@ Partial Class Konfiguration
         Me.Sensor5.Name = "Sensor5"
         Me.Sensor5.ReadOnly = True
         Me.Sensor5.Size = New System.Drawing.Size(34, 20)
-        Me.Sensor5.TabIndex = RowSensorTable_ADDR
+        Me.Sensor5.TabIndex = 39
         Me.Sensor5.Text = "6"
         Me.Sensor5.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
         '
@@ -1892,7 +1892,7 @@ Partial Class Konfiguration
         '
         Me.ButtonKonfigÜbertragen.Location = New System.Drawing.Point(619, 10)
         Me.ButtonKonfigÜbertragen.Name = "ButtonKonfigÜbertragen"
-        Me.ButtonKonfigÜbertragen.Size = New System.Drawing.Size(75, ColSensorTable_ADDR)
+        Me.ButtonKonfigÜbertragen.Size = New System.Drawing.Size(75, 23)
         Me.ButtonKonfigÜbertragen.TabIndex = 8
         Me.ButtonKonfigÜbertragen.Text = "Übertragen"
         Me.ButtonKonfigÜbertragen.UseVisualStyleBackColor = True
@@ -1901,7 +1901,7 @@ Partial Class Konfiguration
         '
         Me.ButtonKonfigAuslesen.Location = New System.Drawing.Point(538, 10)
         Me.ButtonKonfigAuslesen.Name = "ButtonKonfigAuslesen"
-        Me.ButtonKonfigAuslesen.Size = New System.Drawing.Size(75, ColSensorTable_ADDR)
+        Me.ButtonKonfigAuslesen.Size = New System.Drawing.Size(75, 23)
         Me.ButtonKonfigAuslesen.TabIndex = 7
         Me.ButtonKonfigAuslesen.Text = "Auslesen"
         Me.ButtonKonfigAuslesen.UseVisualStyleBackColor = True

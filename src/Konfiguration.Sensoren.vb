@@ -72,7 +72,7 @@ Partial Public Class Konfiguration
         If Asc(Mid(DataPackage, 36, 1)) <> 255 Then SensorX11.Text = CStr(Asc(Mid(DataPackage, 36, 1)) + 1) Else SensorX11.Text = ""
         If Asc(Mid(DataPackage, 37, 1)) <> 255 Then SensorX12.Text = CStr(Asc(Mid(DataPackage, 37, 1)) + 1) Else SensorX12.Text = ""
         If Asc(Mid(DataPackage, 38, 1)) <> 255 Then SensorX13.Text = CStr(Asc(Mid(DataPackage, 38, 1)) + 1) Else SensorX13.Text = ""
-        If Asc(Mid(DataPackage, RowSensorTable_ADDR, 1)) <> 255 Then SensorX14.Text = CStr(Asc(Mid(DataPackage, RowSensorTable_ADDR, 1)) + 1) Else SensorX14.Text = ""
+        If Asc(Mid(DataPackage, 39, 1)) <> 255 Then SensorX14.Text = CStr(Asc(Mid(DataPackage, 39, 1)) + 1) Else SensorX14.Text = ""
         If Asc(Mid(DataPackage, 40, 1)) <> 255 Then SensorX15.Text = CStr(Asc(Mid(DataPackage, 40, 1)) + 1) Else SensorX15.Text = ""
         If Asc(Mid(DataPackage, 41, 1)) <> 255 Then SensorX16.Text = CStr(Asc(Mid(DataPackage, 41, 1)) + 1) Else SensorX16.Text = ""
         ' The eight Y cells come from bytes 42 to 49 and follow the same 255 rule.
