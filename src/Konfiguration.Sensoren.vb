@@ -123,7 +123,7 @@ Partial Public Class Konfiguration
                 cnt += 1
                 ' The indexer is (column, row). The byte is shown in hex without a leading zero,
                 ' so 10 shows as "A".
-                DataGridView(x, y).Value = Hex(CInt(Asc(Mid(DataPackage, cnt, 1))))
+                DataGridView(x, y).Value = Hex(Asc(Mid(DataPackage, cnt, 1)))
             Next x
         Next y
 
@@ -278,11 +278,8 @@ Partial Public Class Konfiguration
     'Request the sensor configuration table over the serial port
     Public Sub Request_Sensoreinstellungen()
         'Request the configuration table
-        Dim DataSend As String
         ' The request is command "0" framed by StartPackage and EndPackage.
-        DataSend = StartPackage & "0" & EndPackage
-
-        WriteDataOverSerialPort(DataSend)
+        WriteDataOverSerialPort(StartPackage & "0" & EndPackage)
     End Sub
 
     Private Sub ButtonÜbertragen_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonÜbertragen.Click
@@ -460,7 +457,7 @@ Partial Public Class Konfiguration
         ' value at index 200 is dropped.
         Chart.Series(0).Points(0).XValue = 0
         Chart.Series(1).Points(0).YValues(0) = Mode
-        Chart.Series(1).Points(0).XValue = CDbl(0)
+        Chart.Series(1).Points(0).XValue = 0
 
         'Toggle new Maximum values
         If Value > Max Then Max = Value

@@ -25,7 +25,6 @@ Partial Public Class Konfiguration
         Dim Data As Byte
         Dim startfound As Boolean
         Dim endfound As Boolean
-        Dim LenResult As Integer
 
         ' Data arriving while the port is marked closed is left unread.
         If comOpen = False Then Return
@@ -62,7 +61,6 @@ Partial Public Class Konfiguration
             If (String.IsNullOrEmpty(Result) = False And comOpen = True) Then
                 If (Strings.Left(Result, 1) = "U") And (Strings.Right(Result, 2) = vbCrLf) Then
 
-                    LenResult = Len(Result)
                     'Tastentreiber, Baudrate, Sensoren Anzahl
                     If Asc(Mid(Result, 2, 1)) = 32 Then
                         ' This handler runs on a serial port worker thread. Invoke runs the loader
@@ -122,8 +120,7 @@ Partial Public Class Konfiguration
         If comOpen = False Then If Try_to_Connect() = False Then Exit Sub
 
         'send it
-        Dim comand As String = StartPackage & Chr(Type) & Data & EndPackage
-        WriteDataOverSerialPort(comand)
+        WriteDataOverSerialPort(StartPackage & Chr(Type) & Data & EndPackage)
     End Sub
 #End Region
 
@@ -196,7 +193,7 @@ Partial Public Class Konfiguration
     Public Sub PortsSchließen()
         If comOpen = False Then Exit Sub
 
-        Schwellwert(SensorNum) = Convert.ToInt32(NumericUpDownSchwellwert.Value)
+        Schwellwert(SensorNum) = NumericUpDownSchwellwert.Value
 
         Dim SensorActive As Integer
         If CheckBoxAktiv.Checked = True Then
@@ -206,7 +203,7 @@ Partial Public Class Konfiguration
         End If
         ' Each field is built with Chr, so SensorNum, the threshold and the active flag are meant
         ' to stay within 0 to 255, one byte each.
-        SendData(33, Chr(SensorNum) & Chr(Convert.ToInt32(NumericUpDownSchwellwert.Value)) & Chr(SensorActive))
+        SendData(33, Chr(SensorNum) & Chr(NumericUpDownSchwellwert.Value) & Chr(SensorActive))
         NumericUpDownSchwellwert.Enabled = False
         CheckBoxAktiv.Enabled = False
         ButtonÜbertragen.Enabled = False
@@ -295,8 +292,7 @@ Partial Public Class Konfiguration
         If comOpen = False Then If Try_to_Connect() = False Then Exit Sub
 
         'send it
-        Dim comand As String = StartPackage & Chr(255) & EndPackage
-        WriteDataOverSerialPort(comand)
+        WriteDataOverSerialPort(StartPackage & Chr(255) & EndPackage)
 
     End Sub
 
