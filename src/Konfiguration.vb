@@ -91,7 +91,7 @@ Partial Public Class Konfiguration
 
     'Adressen der Variablen im Flash/EEPROM des µC
     Const FirmwareVer_ADDR As Integer = 0           'Firmware Version
-    Const FirmwareReV_ADDR As Integer = 1           'Firmware Revision
+    Const FirmwareRev_ADDR As Integer = 1           'Firmware Revision
     ''' <summary>
     ''' Each keyboard mode has its own address instead of one shared mode value, so USB, PS/2 and
     ''' matrix are written as separate entries.
