@@ -1,6 +1,6 @@
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 
-' Jobs without the controller: start, edit layout, quit with the port closed, info.
+' What the program does without the controller: start, edit layout, quit with the port closed, info.
 Public Class FormTests
 
     <Fact>

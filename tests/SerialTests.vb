@@ -1,4 +1,4 @@
-' Jobs on the serial line, with the test playing the controller through a Peer.
+' What the program does on the serial line, with the test playing the controller through a Peer.
 Public Class SerialTests
 
     Private Shared ReadOnly Reset As Byte() = {85, 2, 1, 13, 10}
